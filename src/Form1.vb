@@ -1,0 +1,81 @@
+Public Class Form1
+
+    'Set variables
+    Private openedFile As String
+
+    'Shuffle strings in array
+    Public Function mixx(arr As Array)
+        Dim A As Array
+        A = arr
+        Randomize()
+        Dim i As Integer
+        Dim w, f, r, y
+        Do Until i > 10000
+            ' Int(Rnd() * Length) yields an index from 0 to Length - 1; with 5 lines, 0 through 4.
+            r = Int(Rnd() * A.Length)
+            y = Int(Rnd() * A.Length)
+            w = A(r)
+            f = A(y)
+            A(y) = w
+            A(r) = f
+            i += 1
+        Loop
+        Return A
+    End Function
+
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub OpenListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenListToolStripMenuItem.Click
+        Dim file As New OpenFileDialog
+        If file.ShowDialog = DialogResult.OK Then
+            TextBox1.Text = My.Computer.FileSystem.ReadAllText(file.FileName)
+            openedFile = file.FileName
+        End If
+    End Sub
+
+    Private Sub SaveListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveListToolStripMenuItem.Click
+        ' Only writes once Open list has set openedFile; False overwrites the file instead of
+        ' appending.
+        If Not String.IsNullOrEmpty(openedFile) Then
+            My.Computer.FileSystem.WriteAllText(openedFile, TextBox1.Text, False)
+        End If
+    End Sub
+
+    Private Sub SaveListAsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveListAsToolStripMenuItem.Click
+        Dim file As New SaveFileDialog
+        file.FileName = "WordList"
+        file.Filter = "Unicode text file (*.txt)|*.txt|All files (*.*)|*.*"
+        If file.ShowDialog = DialogResult.OK Then
+            My.Computer.FileSystem.WriteAllText(file.FileName, TextBox1.Text, False)
+        End If
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs)
+        If Not String.IsNullOrEmpty(TextBox1.Text) Then
+            Dim arrayFromText() As String = mixx(TextBox1.Lines)
+            TextBox1.Lines = arrayFromText
+        End If
+    End Sub
+
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' When checked, the whole list is reordered; otherwise one random line is shown in Label1.
+        If CheckBox1.Checked = True Then
+            If Not String.IsNullOrEmpty(TextBox1.Text) Then
+                Dim arrayFromText() As String = mixx(TextBox1.Lines)
+                TextBox1.Lines = arrayFromText
+            End If
+        Else
+            If Not String.IsNullOrEmpty(TextBox1.Text) Then
+                Dim rValue As Integer = Int(Rnd() * TextBox1.Lines.Length)
+                Label1.Text = TextBox1.Lines(rValue)
+            End If
+        End If
+    End Sub
+
+    Private Sub AboutThisApplicationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutThisApplicationToolStripMenuItem.Click
+        AboutBox1.Show()
+    End Sub
+End Class
