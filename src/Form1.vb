@@ -69,6 +69,7 @@ Public Class Form1
             End If
         Else
             If Not String.IsNullOrEmpty(TextBox1.Text) Then
+                Randomize()
                 Dim rValue As Integer = Int(Rnd() * TextBox1.Lines.Length)
                 Label1.Text = TextBox1.Lines(rValue)
             End If
