@@ -14,7 +14,6 @@ Public Class FrmMainTests
     Public Sub GoWithACountThatIsNoNumberShowsInvalidNumber()
         Using form As New String_Randomizer.frmMain
             form.Show()
-            form.TextBox1.Text = "old"
             form.txtNum.Text = "ten"
             Dim message As String = Nothing
             ' Mono's message box keeps its text in this field.
