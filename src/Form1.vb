@@ -36,7 +36,7 @@ Public Class Form1
     End Sub
 
     Private Sub SaveListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveListToolStripMenuItem.Click
-        ' Only writes once Open list has set openedFile; False overwrites the file instead of
+        ' Only writes once Open list or Save as has set openedFile; False overwrites the file instead of
         ' appending.
         If Not String.IsNullOrEmpty(openedFile) Then
             My.Computer.FileSystem.WriteAllText(openedFile, TextBox1.Text, False)
@@ -49,6 +49,7 @@ Public Class Form1
         file.Filter = "Unicode text file (*.txt)|*.txt|All files (*.*)|*.*"
         If file.ShowDialog = DialogResult.OK Then
             My.Computer.FileSystem.WriteAllText(file.FileName, TextBox1.Text, False)
+            openedFile = file.FileName
         End If
     End Sub
 

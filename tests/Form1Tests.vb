@@ -20,6 +20,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub RandomizeSeedsThePickFromTheClock()
+        Dim lines = Enumerable.Range(1, 10000).Select(Function(n) "line " & n).ToArray()
+        Using form = Shown(lines)
+            Rnd(-1)
+            form.Button2.PerformClick()
+            Rnd(-1)
+            Assert.NotEqual(lines(Int(Rnd() * lines.Length)), form.Label1.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RandomizeWithBoxTickedShufflesTheWholeList()
         Dim lines = Enumerable.Range(1, 20).Select(Function(n) "line " & n).ToArray()
         Using form = Shown(lines)
@@ -61,6 +72,10 @@ Public Class Form1Tests
                 form.SaveListAsToolStripMenuItem.PerformClick()
             End Using
             Assert.Equal("three", File.ReadAllText(copy))
+            form.TextBox1.Text = "four"
+            form.SaveListToolStripMenuItem.PerformClick()
+            Assert.Equal("four", File.ReadAllText(copy))
+            Assert.Equal("three", File.ReadAllText(list))
         End Using
         Directory.Delete(folder, True)
     End Sub
