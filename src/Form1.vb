@@ -5,22 +5,20 @@ Public Class Form1
 
     'Shuffle strings in array
     Public Function mixx(arr As Array)
-        Dim A As Array
-        A = arr
         Randomize()
         Dim i As Integer
         Dim w, f, r, y
         Do Until i > 10000
             ' Int(Rnd() * Length) yields an index from 0 to Length - 1; with 5 lines, 0 through 4.
-            r = Int(Rnd() * A.Length)
-            y = Int(Rnd() * A.Length)
-            w = A(r)
-            f = A(y)
-            A(y) = w
-            A(r) = f
+            r = Int(Rnd() * arr.Length)
+            y = Int(Rnd() * arr.Length)
+            w = arr(r)
+            f = arr(y)
+            arr(y) = w
+            arr(r) = f
             i += 1
         Loop
-        Return A
+        Return arr
     End Function
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
@@ -55,8 +53,7 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs)
         If Not String.IsNullOrEmpty(TextBox1.Text) Then
-            Dim arrayFromText() As String = mixx(TextBox1.Lines)
-            TextBox1.Lines = arrayFromText
+            TextBox1.Lines = mixx(TextBox1.Lines)
         End If
     End Sub
 
@@ -65,8 +62,7 @@ Public Class Form1
         ' When checked, the whole list is reordered; otherwise one random line is shown in Label1.
         If CheckBox1.Checked = True Then
             If Not String.IsNullOrEmpty(TextBox1.Text) Then
-                Dim arrayFromText() As String = mixx(TextBox1.Lines)
-                TextBox1.Lines = arrayFromText
+                TextBox1.Lines = mixx(TextBox1.Lines)
             End If
         Else
             If Not String.IsNullOrEmpty(TextBox1.Text) Then
