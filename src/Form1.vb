@@ -7,15 +7,15 @@ Public Class Form1
     Public Function mixx(arr As Array)
         Randomize()
         Dim i As Integer
-        Dim w, f, r, y
+        Dim firstItem, secondItem, first, second
         Do Until i > 10000
             ' Int(Rnd() * Length) yields an index from 0 to Length - 1; with 5 lines, 0 through 4.
-            r = Int(Rnd() * arr.Length)
-            y = Int(Rnd() * arr.Length)
-            w = arr(r)
-            f = arr(y)
-            arr(y) = w
-            arr(r) = f
+            first = Int(Rnd() * arr.Length)
+            second = Int(Rnd() * arr.Length)
+            firstItem = arr(first)
+            secondItem = arr(second)
+            arr(second) = firstItem
+            arr(first) = secondItem
             i += 1
         Loop
         Return arr
